@@ -335,6 +335,6 @@ Public Class DateienSavLoad
     Private Sub GleisNToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GleisNToolStripMenuItem.Click
         ' Image.FromFile keeps the file open while the image is in use. The path is relative to
         ' the working directory.
-        Form1.PictureBox1.Image = System.Drawing.Image.FromFile("bilder\n_bahn_2.gif")
+        Form1.PictureBox1.Image = System.Drawing.Image.FromFile("bilder/n_bahn_2.gif")
     End Sub
 End Class
