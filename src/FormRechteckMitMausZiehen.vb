@@ -161,10 +161,10 @@ Public Class FormRechteckMitMausZiehen
     End Sub
 
     Private Sub LinieInFormToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinieInFormToolStripMenuItem.Click
-
+        Cod = "FormLinie"
     End Sub
 
     Private Sub LinieInPicToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinieInPicToolStripMenuItem.Click
-
+        Cod = "PicBoxLinie"
     End Sub
 End Class
