@@ -74,7 +74,8 @@ Public Class DateienSavLoad
         ' The list is cleared first, so a missing file leaves it empty.
         ListBox.Items.Clear()
 
-        Dim fi As New System.IO.FileInfo(sFile)
+        ' Mono with MONO_IOMAP finds a relative path with backslashes only in its full form.
+        Dim fi As New System.IO.FileInfo(System.IO.Path.GetFullPath(sFile))
         Dim sr As System.IO.StreamReader
         Dim s As String
 
