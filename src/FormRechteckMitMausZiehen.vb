@@ -112,9 +112,10 @@ Public Class FormRechteckMitMausZiehen
                     Dim rect As New Rectangle(PX, PY, e.X - PX, e.Y - PY)
                     g = PictureBox1.CreateGraphics()
                     Dim myPen As New Pen(Color.Red, 2)
-                    ' Repainting the form and its children erases the previous rectangle before
-                    ' the new one is drawn.
-                    Me.Refresh()
+                    ' Repainting the picture box erases the previous rectangle before the new one
+                    ' is drawn. It is repainted at once; a repaint of the form leaves the child's
+                    ' repaint queued under Mono, and that wipes the new rectangle.
+                    PictureBox1.Refresh()
                     g.DrawRectangle(myPen, rect)
                 End If
             ElseIf Cod = "PicBoxLinie" Then
