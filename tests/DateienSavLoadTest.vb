@@ -1,0 +1,78 @@
+Public Class DateienSavLoadTest
+    Inherits Fenstertest
+
+    Private Shared Sub Fuellen(ByVal Liste As ListBox, ByVal ParamArray Eintraege() As String)
+        Liste.Items.Clear()
+        Liste.Items.AddRange(Eintraege)
+    End Sub
+
+    Private Shared Function Eintraege(ByVal Liste As ListBox) As String()
+        Return Liste.Items.Cast(Of String)().ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ProgrammlisteEinfuegenEditierenLoeschen()
+        Dim f As DateienSavLoad = Oeffnen(Of DateienSavLoad)()
+        Dim Liste As ListBox = Hauptfenster.ListBox4
+        Fuellen(Liste, "A", "B", "C", "D")
+
+        Liste.SelectedIndex = 1
+        Hauptfenster.TextBox3.Text = "Neu"
+        f.Einfugen.PerformClick()
+        Assert.Equal({"A", "Neu", "B", "C", "D"}, Eintraege(Liste))
+
+        Liste.SelectedIndex = 2
+        Hauptfenster.TextBox3.Text = "X"
+        f.editiere.PerformClick()
+        Assert.Equal({"A", "Neu", "X", "C", "D"}, Eintraege(Liste))
+
+        ' Nothing selected: Editieren changes nothing.
+        Liste.SelectedIndex = -1
+        f.editiere.PerformClick()
+        Assert.Equal({"A", "Neu", "X", "C", "D"}, Eintraege(Liste))
+
+        ' The first entry stays.
+        Liste.SelectedIndex = 0
+        f.Del.PerformClick()
+        Assert.Equal(5, Liste.Items.Count)
+
+        ' After the last entry, the one before is selected; otherwise the following one.
+        Liste.SelectedIndex = 4
+        f.Del.PerformClick()
+        Assert.Equal({"A", "Neu", "X", "C"}, Eintraege(Liste))
+        Assert.Equal(3, Liste.SelectedIndex)
+        Liste.SelectedIndex = 1
+        f.Del.PerformClick()
+        Assert.Equal({"A", "X", "C"}, Eintraege(Liste))
+        Assert.Equal("X", Liste.SelectedItem)
+    End Sub
+
+    <Fact>
+    Public Sub BefehlslisteEinfuegenEditierenLoeschen()
+        Dim f As DateienSavLoad = Oeffnen(Of DateienSavLoad)()
+        Dim Liste As ListBox = Hauptfenster.ListBox3
+        Fuellen(Liste, "A", "B", "C")
+
+        Liste.SelectedIndex = 1
+        Hauptfenster.TextBox3.Text = "Neu"
+        f.Button1.PerformClick()
+        Assert.Equal({"A", "Neu", "B", "C"}, Eintraege(Liste))
+
+        Liste.SelectedIndex = 2
+        Hauptfenster.TextBox3.Text = "X"
+        f.Button2.PerformClick()
+        Assert.Equal({"A", "Neu", "X", "C"}, Eintraege(Liste))
+
+        Liste.SelectedIndex = 3
+        f.Button3.PerformClick()
+        Assert.Equal({"A", "Neu", "X"}, Eintraege(Liste))
+        Assert.Equal(2, Liste.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub RechteMaustasteOeffnetKontextmenue()
+        Dim f As DateienSavLoad = Oeffnen(Of DateienSavLoad)()
+        Maus(f, "OnMouseMove", MouseButtons.Right, 20, 120)
+        Assert.True(f.ContextMenuStrip1.Visible)
+    End Sub
+End Class
