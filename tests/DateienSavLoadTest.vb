@@ -1,15 +1,6 @@
 Public Class DateienSavLoadTest
     Inherits Fenstertest
 
-    Private Shared Sub Fuellen(ByVal Liste As ListBox, ByVal ParamArray Eintraege() As String)
-        Liste.Items.Clear()
-        Liste.Items.AddRange(Eintraege)
-    End Sub
-
-    Private Shared Function Eintraege(ByVal Liste As ListBox) As String()
-        Return Liste.Items.Cast(Of String)().ToArray()
-    End Function
-
     <Fact>
     Public Sub ProgrammlisteEinfuegenEditierenLoeschen()
         Dim f As DateienSavLoad = Oeffnen(Of DateienSavLoad)()

@@ -1,16 +1,11 @@
 Public Class DateienTest
     Inherits Fenstertest
 
-    Private Shared Function Eintraege(ByVal Liste As ListBox) As String()
-        Return Liste.Items.Cast(Of String)().ToArray()
-    End Function
-
     <Fact>
     Public Sub ProgrammSpeichernLoeschenLaden()
         Dim f As DateienSavLoad = Oeffnen(Of DateienSavLoad)()
         Dim Liste As ListBox = Hauptfenster.ListBox4
-        Liste.Items.Clear()
-        Liste.Items.AddRange({"A", "", "C"})
+        Fuellen(Liste, "A", "", "C")
 
         f.Programm02ToolStripMenuItem1.PerformClick()
         f.LöschenToolStripMenuItem.PerformClick()
@@ -28,8 +23,7 @@ Public Class DateienTest
     Public Sub BefehleSpeichernUndStandardLaden()
         Dim f As DateienSavLoad = Oeffnen(Of DateienSavLoad)()
         Dim Liste As ListBox = Hauptfenster.ListBox3
-        Liste.Items.Clear()
-        Liste.Items.AddRange({"B1", "B2"})
+        Fuellen(Liste, "B1", "B2")
 
         f.ToolStripMenuItem2.PerformClick()
         f.ToolStripMenuItem9.PerformClick()

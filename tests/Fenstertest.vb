@@ -48,6 +48,15 @@ Public MustInherit Class Fenstertest
         End Using
     End Function
 
+    Protected Shared Sub Fuellen(ByVal Liste As ListBox, ByVal ParamArray Eintraege() As String)
+        Liste.Items.Clear()
+        Liste.Items.AddRange(Eintraege)
+    End Sub
+
+    Protected Shared Function Eintraege(ByVal Liste As ListBox) As String()
+        Return Liste.Items.Cast(Of String)().ToArray()
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
             If f IsNot Hauptfenster Then f.Close()
