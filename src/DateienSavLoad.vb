@@ -186,14 +186,14 @@ Public Class DateienSavLoad
 
     Private Sub Del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Del.Click
         Dim AnzahlItems As Integer = Form1.ListBox4.SelectedIndex
-        ' The first entry is never deleted here.
-        If Form1.ListBox4.SelectedIndex = 0 Then
+        ' The first entry is never deleted here, and with nothing selected nothing is.
+        If Form1.ListBox4.SelectedIndex <= 0 Then
 
             Exit Sub
         Else
 
 
-            Form1.ListBox4.Items.Remove(Form1.ListBox4.SelectedItem)
+            Form1.ListBox4.Items.RemoveAt(AnzahlItems)
 
             ' When the last entry was removed, the old index now equals the count. The selection
             ' moves back one: with 5 entries, deleting index 4 leaves 4 and selects 3. Otherwise
@@ -210,12 +210,12 @@ Public Class DateienSavLoad
 
     Private Sub Del_items02()
         Dim AnzahlItems As Integer = Form1.ListBox3.SelectedIndex
-        If Form1.ListBox3.SelectedIndex = 0 Then
+        If Form1.ListBox3.SelectedIndex <= 0 Then
             Exit Sub
         Else
 
 
-            Form1.ListBox3.Items.Remove(Form1.ListBox3.SelectedItem)
+            Form1.ListBox3.Items.RemoveAt(AnzahlItems)
 
             If Form1.ListBox3.Items.Count = AnzahlItems Then
                 AnzahlItems = AnzahlItems - 1
@@ -233,6 +233,7 @@ Public Class DateienSavLoad
     Private Sub Einfugen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Einfugen.Click
 
         ' Inserts the text before the selected entry, so a selection is needed.
+        If Form1.ListBox4.SelectedIndex = -1 Then Exit Sub
         Form1.ListBox4.Items.Insert((Form1.ListBox4.SelectedIndex), Form1.TextBox3.Text)
     End Sub
     Private Sub progDatLesen()
@@ -243,6 +244,7 @@ Public Class DateienSavLoad
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Einfügen
+        If Form1.ListBox3.SelectedIndex = -1 Then Exit Sub
         Form1.ListBox3.Items.Insert((Form1.ListBox3.SelectedIndex), Form1.TextBox3.Text)
     End Sub
 

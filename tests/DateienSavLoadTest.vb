@@ -36,6 +36,16 @@ Public Class DateienSavLoadTest
         f.Del.PerformClick()
         Assert.Equal({"A", "X", "C"}, Eintraege(Liste))
         Assert.Equal("X", Liste.SelectedItem)
+
+        ' Of two equal entries the selected one goes; with nothing selected Einfügen
+        ' and Löschen do nothing.
+        Fuellen(Liste, "A", "B", "C", "B")
+        Liste.SelectedIndex = 3
+        f.Del.PerformClick()
+        Liste.SelectedIndex = -1
+        f.Del.PerformClick()
+        f.Einfugen.PerformClick()
+        Assert.Equal({"A", "B", "C"}, Eintraege(Liste))
     End Sub
 
     <Fact>
@@ -58,6 +68,14 @@ Public Class DateienSavLoadTest
         f.Button3.PerformClick()
         Assert.Equal({"A", "Neu", "X"}, Eintraege(Liste))
         Assert.Equal(2, Liste.SelectedIndex)
+
+        Fuellen(Liste, "A", "B", "C", "B")
+        Liste.SelectedIndex = 3
+        f.Button3.PerformClick()
+        Liste.SelectedIndex = -1
+        f.Button3.PerformClick()
+        f.Button1.PerformClick()
+        Assert.Equal({"A", "B", "C"}, Eintraege(Liste))
     End Sub
 
     <Fact>
