@@ -49,13 +49,16 @@ Public Class FormRechteckMitMausZiehen
                 ' Only the left button draws a rectangle, though any button starts a drag.
                 If e.Button = Windows.Forms.MouseButtons.Left Then
                     ' The anchor is the press point. For a press at (10,20) and the mouse at
-                    ' (50,60) the rectangle is 40 by 40.
-                    Dim rect As New Rectangle(FX, FY, e.X - FX, e.Y - FY)
+                    ' (50,60) the rectangle is 40 by 40. Dragged up or left, the press point is the
+                    ' opposite corner, so width and height stay positive.
+                    Dim rect As New Rectangle(Math.Min(FX, e.X), Math.Min(FY, e.Y), Math.Abs(e.X - FX), Math.Abs(e.Y - FY))
                     g = Me.CreateGraphics()
                     Dim myPen As New Pen(Color.Blue, 1)
                     ' Nothing is erased between moves, so every intermediate rectangle stays on
                     ' the form until it is repainted.
                     g.DrawRectangle(myPen, rect)
+                    myPen.Dispose()
+                    g.Dispose()
                 End If
             ElseIf Cod = "FormLinie" Then
                 ' The last entry is the line begun by the latest MouseDown in this mode.
@@ -76,6 +79,7 @@ Public Class FormRechteckMitMausZiehen
                 For i As Integer = 0 To myPaintList.Count - 1
                     g.DrawLine(Pens.Black, myPaintList(i).ptStart.X, myPaintList(i).ptStart.Y, myPaintList(i).ptEnd.X, myPaintList(i).ptEnd.Y)
                 Next
+                g.Dispose()
 
             Else
 
@@ -109,7 +113,7 @@ Public Class FormRechteckMitMausZiehen
 
             If Cod = "PicBoxRechteck" Then
                 If e.Button = Windows.Forms.MouseButtons.Left Then
-                    Dim rect As New Rectangle(PX, PY, e.X - PX, e.Y - PY)
+                    Dim rect As New Rectangle(Math.Min(PX, e.X), Math.Min(PY, e.Y), Math.Abs(e.X - PX), Math.Abs(e.Y - PY))
                     g = PictureBox1.CreateGraphics()
                     Dim myPen As New Pen(Color.Red, 2)
                     ' Repainting the picture box erases the previous rectangle before the new one
@@ -117,6 +121,8 @@ Public Class FormRechteckMitMausZiehen
                     ' repaint queued under Mono, and that wipes the new rectangle.
                     PictureBox1.Refresh()
                     g.DrawRectangle(myPen, rect)
+                    myPen.Dispose()
+                    g.Dispose()
                 End If
             ElseIf Cod = "PicBoxLinie" Then
                 colmyPaintPic = myPaintListPic(myPaintListPic.Count - 1)
@@ -133,6 +139,7 @@ Public Class FormRechteckMitMausZiehen
                 For i As Integer = 0 To myPaintListPic.Count - 1
                     myG.DrawLine(Pens.Black, myPaintListPic(i).ptStart.X, myPaintListPic(i).ptStart.Y, myPaintListPic(i).ptEnd.X, myPaintListPic(i).ptEnd.Y)
                 Next
+                myG.Dispose()
 
             Else
 

@@ -5,8 +5,9 @@ Public Class Fxx
  
     Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
 
-        ' Reloaded on every paint. The path is relative to the working directory.
-        bild = New Bitmap("test.bmp")
+        ' Loaded on the first paint and kept for the later ones. The path is relative to the
+        ' working directory.
+        If bild Is Nothing Then bild = New Bitmap("test.bmp")
 
         Dim ziel As New Rectangle(0, 0, 480, 270)
         Dim quelle As New Rectangle(0, 0, 480, 270)

@@ -41,6 +41,7 @@ Public Class InFomZiehen
             For i As Integer = 0 To myPaintList.Count - 1
                 g.DrawLine(Pens.Black, myPaintList(i).ptStart.X, myPaintList(i).ptStart.Y, myPaintList(i).ptEnd.X, myPaintList(i).ptEnd.Y)
             Next
+            g.Dispose()
         End If
 
     End Sub
