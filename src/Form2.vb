@@ -1,7 +1,7 @@
 Imports System.IO
 Public Class Form2
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ListBox1.Items.Add("Eintrag 1")

@@ -27,7 +27,7 @@ Public Class FormRechteckMitMausZiehen
     Private myPaintListPic As New List(Of myPaintStructPic)
     Private colmyPaintPic As myPaintStructPic
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub FormRechteckMitMausZiehen_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
 
         bDraw = True
         If Cod = "FormRechteck" Then
@@ -42,7 +42,7 @@ Public Class FormRechteckMitMausZiehen
         End If
     End Sub
 
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub FormRechteckMitMausZiehen_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If bDraw = True Then
 
             If Cod = "FormRechteck" Then
@@ -88,7 +88,7 @@ Public Class FormRechteckMitMausZiehen
         End If
     End Sub
 
-    Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub FormRechteckMitMausZiehen_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         bDraw = False
     End Sub
 

@@ -9,7 +9,7 @@ Public Class InFomZiehen
     Private myPaintList As New List(Of myPaintStruct)
     Private colmyPaint As myPaintStruct
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub InFomZiehen_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         'Startpunkt der Linie im Struct ablegen
         colmyPaint.ptStart = e.Location
 
@@ -20,7 +20,7 @@ Public Class InFomZiehen
         bDraw = True
     End Sub
 
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub InFomZiehen_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If bDraw = True Then
 
             ' The entry is a structure copy, so it is written back below.
@@ -46,7 +46,7 @@ Public Class InFomZiehen
 
     End Sub
 
-    Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub InFomZiehen_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         bDraw = False
     End Sub
 End Class
