@@ -129,7 +129,7 @@ Public Class DateienSavLoad
     ''' Since the list is disabled just before the test, only the Else branch runs. The selected
     ''' entry is replaced by the text of TextBox3.
     ''' </summary>
-    Sub einfugen0()
+    Sub ProgrammEditieren()
         ' With nothing selected there is no entry to replace, so nothing changes.
         If Form1.ListBox4.SelectedIndex = -1 Then Exit Sub
         Form1.ListBox4.Enabled = False
@@ -143,7 +143,7 @@ Public Class DateienSavLoad
         End With
         Form1.ListBox4.Enabled = True
     End Sub
-    Sub einfugen00()
+    Sub BefehlEditieren()
         If Form1.ListBox3.SelectedIndex = -1 Then Exit Sub
         Form1.ListBox3.Enabled = False
         With Form1.ListBox3
@@ -185,7 +185,7 @@ Public Class DateienSavLoad
     End Sub
 
     Private Sub Del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Del.Click
-        Dim AnzahlItems As Integer = Form1.ListBox4.SelectedIndex
+        Dim AuswahlIndex As Integer = Form1.ListBox4.SelectedIndex
         ' The first entry is never deleted here, and with nothing selected nothing is.
         If Form1.ListBox4.SelectedIndex <= 0 Then
 
@@ -193,48 +193,48 @@ Public Class DateienSavLoad
         Else
 
 
-            Form1.ListBox4.Items.RemoveAt(AnzahlItems)
+            Form1.ListBox4.Items.RemoveAt(AuswahlIndex)
 
             ' When the last entry was removed, the old index now equals the count. The selection
             ' moves back one: with 5 entries, deleting index 4 leaves 4 and selects 3. Otherwise
             ' the same index now shows the following entry.
-            If Form1.ListBox4.Items.Count = AnzahlItems Then
-                AnzahlItems = AnzahlItems - 1
-                Form1.ListBox4.SelectedIndex = AnzahlItems
+            If Form1.ListBox4.Items.Count = AuswahlIndex Then
+                AuswahlIndex = AuswahlIndex - 1
+                Form1.ListBox4.SelectedIndex = AuswahlIndex
             End If
 
-            Form1.ListBox4.SelectedIndex = AnzahlItems
+            Form1.ListBox4.SelectedIndex = AuswahlIndex
 
         End If
     End Sub
 
     Private Sub Del_items02()
-        Dim AnzahlItems As Integer = Form1.ListBox3.SelectedIndex
+        Dim AuswahlIndex As Integer = Form1.ListBox3.SelectedIndex
         If Form1.ListBox3.SelectedIndex <= 0 Then
             Exit Sub
         Else
 
 
-            Form1.ListBox3.Items.RemoveAt(AnzahlItems)
+            Form1.ListBox3.Items.RemoveAt(AuswahlIndex)
 
-            If Form1.ListBox3.Items.Count = AnzahlItems Then
-                AnzahlItems = AnzahlItems - 1
-                Form1.ListBox3.SelectedIndex = AnzahlItems
+            If Form1.ListBox3.Items.Count = AuswahlIndex Then
+                AuswahlIndex = AuswahlIndex - 1
+                Form1.ListBox3.SelectedIndex = AuswahlIndex
             End If
 
-            Form1.ListBox3.SelectedIndex = AnzahlItems
+            Form1.ListBox3.SelectedIndex = AuswahlIndex
 
         End If
     End Sub
     Private Sub editiere_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editiere.Click
-        Call einfugen0()
+        Call ProgrammEditieren()
     End Sub
 
     Private Sub Einfugen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Einfugen.Click
 
         ' Inserts the text before the selected entry, so a selection is needed.
         If Form1.ListBox4.SelectedIndex = -1 Then Exit Sub
-        Form1.ListBox4.Items.Insert((Form1.ListBox4.SelectedIndex), Form1.TextBox3.Text)
+        Form1.ListBox4.Items.Insert(Form1.ListBox4.SelectedIndex, Form1.TextBox3.Text)
     End Sub
     Private Sub progDatLesen()
         Dim strDatei As String = "Programme\Programm01.txt"
@@ -245,11 +245,11 @@ Public Class DateienSavLoad
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Einfügen
         If Form1.ListBox3.SelectedIndex = -1 Then Exit Sub
-        Form1.ListBox3.Items.Insert((Form1.ListBox3.SelectedIndex), Form1.TextBox3.Text)
+        Form1.ListBox3.Items.Insert(Form1.ListBox3.SelectedIndex, Form1.TextBox3.Text)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Call einfugen00()
+        Call BefehlEditieren()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
